@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents GraphicButton2 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton3 As System.Windows.Forms.Button
+    Friend WithEvents FourParameterButton As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton5 As System.Windows.Forms.Button
+    Friend WithEvents FiveParameterButton As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton7 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton8 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton9 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton10 As System.Windows.Forms.Button
+    Friend WithEvents CircleCountButton As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents GraphicButton12 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton13 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton14 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton15 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton16 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton17 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton18 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton19 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton20 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton21 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton22 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton23 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton24 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton25 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton26 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton27 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton28 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton29 As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton30 As System.Windows.Forms.Button
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar3 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar4 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar5 As System.Windows.Forms.TrackBar
+    Friend WithEvents Esc As System.Windows.Forms.Button
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PrintButton As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+End Class
