@@ -243,15 +243,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Loads the preview picture for figure 1 into PictureBox1. No Handles clause is attached to
-    ''' this method.
+    ''' Loads the preview picture for figure 1 into PictureBox1.
     ''' </summary>
-    Private Sub G1_MouseMove(sender As System.Object, e As System.EventArgs)
+    Private Sub G1_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton1.MouseHover
         Dim preview As Image
         ' Image.FromFile keeps the file open until the Image is disposed. A missing file throws
         ' FileNotFoundException, and a file that is not a valid image throws OutOfMemoryException.
         ' Neither is caught here.
-        preview = Image.FromFile(StartupPath & "\Grafiken\G1.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G1.jpg")
         PictureBox1.Image = preview
     End Sub
 
@@ -263,7 +262,7 @@ Partial Public Class Form1
     Private Sub G2_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton2.MouseHover
         Dim preview As Image
         ' The file is read from disk again on every hover. No preview is cached between calls.
-        preview = Image.FromFile(StartupPath & "\Grafiken\G2.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G2.jpg")
         ' Replaces whatever picture PictureBox1 showed before, including one from a different
         ' button.
         PictureBox1.Image = preview
@@ -271,7 +270,7 @@ Partial Public Class Form1
 
     Private Sub G3_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton3.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G3.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G3.jpg")
         PictureBox1.Image = preview
     End Sub
 
@@ -280,13 +279,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub G4_MouseMove(sender As System.Object, e As System.EventArgs) Handles FourParameterButton.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G4.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G4.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G5_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton5.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G5.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G5.jpg")
         PictureBox1.Image = preview
     End Sub
 
@@ -295,31 +294,31 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub G6_MouseMove(sender As System.Object, e As System.EventArgs) Handles FiveParameterButton.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G6.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G6.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G7_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton7.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G7.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G7.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G8_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton8.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G8.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G8.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G9_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton9.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G9.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G9.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G10_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton10.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G10.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G10.jpg")
         PictureBox1.Image = preview
     End Sub
 
@@ -328,121 +327,121 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub G11_MouseMove(sender As System.Object, e As System.EventArgs) Handles CircleCountButton.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G11.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G11.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G12_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton12.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G12.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G12.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G13_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton13.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G13.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G13.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G14_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton14.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G14.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G14.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G15_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton15.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G15.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G15.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G16_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton16.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G16.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G16.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G17_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton17.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G17.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G17.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G18_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton18.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G18.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G18.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G19_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton19.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G19.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G19.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G20_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton20.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G20.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G20.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G21_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton21.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G21.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G21.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G22_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton22.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G22.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G22.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G23_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton23.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G23.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G23.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G24_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton24.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G24.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G24.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G25_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton25.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G25.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G25.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G26_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton26.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G26.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G26.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G27_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton27.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G27.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G27.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G28_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton28.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G28.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G28.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G29_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton29.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G29.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G29.jpg")
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G30_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton30.MouseHover
         Dim preview As Image
-        preview = Image.FromFile(StartupPath & "\Grafiken\G30.jpg")
+        preview = Image.FromFile(StartupPath & "/Grafiken/G30.jpg")
         PictureBox1.Image = preview
     End Sub
 

@@ -115,4 +115,120 @@ Partial Public Class Form1
         PrintButton.Enabled = True
 
     End Function
+
+    'Die gezeichnete Grafik, die PictureBox1 zeigt und der Drucker übernimmt
+    Dim Bild As Bitmap
+
+    ''' <summary>
+    ''' Draws the turtle figure Name with the slider values into Bild and shows it in PictureBox1.
+    ''' The turtle starts in the middle facing Wert1 degrees (0 = right, anticlockwise).
+    ''' </summary>
+    Private Sub DrawGraphic(Name As String, Wert1 As Single, Wert2 As Single, Wert3 As Single, Wert4 As Single, Wert5 As Single)
+        Bild = New Bitmap(x_max, y_max)
+        Dim g As Graphics = Graphics.FromImage(Bild)
+        g.Clear(Color.White)
+        g.DrawRectangle(_thickPen, 0, 0, x_max - 1, y_max - 1)
+        g.DrawString(Name, font1, brush2, 10, 10)
+        _startX = x_max / 2
+        _startY = y_max / 2
+        Dim Richtung As Single = Wert1
+        Select Case Name
+            Case "G26"
+                'Anzahl Quadrate mal: Quadrat, Linksdrehung, Vorwärtsdistanz
+                For i = 1 To Wert5
+                    For Seite = 1 To 4
+                        Vorwaerts(g, Richtung, Wert4)
+                        Richtung += 90
+                    Next
+                    Richtung += Wert3
+                    Vorwaerts(g, Richtung, Wert2)
+                Next
+            Case "G27", "G28"
+                'Spirale, bis die Schildkröte die Zeichenfläche verlassen hat
+                Dim Distanz As Single = Wert2
+                Do
+                    Vorwaerts(g, Richtung, Distanz)
+                    Richtung += Wert3
+                    Distanz += Wert4
+                Loop Until _startX < 0 Or _startX > x_max Or _startY < 0 Or _startY > y_max
+            Case "G29"
+                'Kreise, bis die Schildkröte wieder in die Anfangsrichtung schaut
+                Do
+                    Vorwaerts(g, Richtung, Wert2)
+                    Kreis(g, Wert3)
+                    Richtung += Wert4
+                Loop Until (Richtung - Wert1) Mod 360 = 0
+            Case "G30"
+                'Stab mit Kreis am Ende, zurück zur Mitte, Linksdrehung
+                For i = 1 To Wert5
+                    Vorwaerts(g, Richtung, Wert2)
+                    Kreis(g, Wert3)
+                    _startX = x_max / 2
+                    _startY = y_max / 2
+                    Richtung += Wert4
+                Next
+        End Select
+        g.Dispose()
+        PictureBox1.Image = Bild
+    End Sub
+
+    'Linie der Länge Distanz in Richtung (Grad), die Schildkröte steht danach am Ende
+    Private Sub Vorwaerts(g As Graphics, Richtung As Single, Distanz As Single)
+        _endX = _startX + Distanz * Math.Cos(Richtung * PI / 180)
+        _endY = _startY - Distanz * Math.Sin(Richtung * PI / 180)
+        g.DrawLine(_thinPen, _startX, _startY, _endX, _endY)
+        _startX = _endX
+        _startY = _endY
+    End Sub
+
+    'Kreis mit Radius um die Schildkröte
+    Private Sub Kreis(g As Graphics, Radius As Single)
+        _startXInt = _startX - Radius
+        _startYInt = _startY - Radius
+        _widthInt = 2 * Radius
+        _heightInt = 2 * Radius
+        g.DrawEllipse(_thinPen, _startXInt, _startYInt, _widthInt, _heightInt)
+    End Sub
+
+    Private Sub TrackBar1_Scroll(sender As System.Object, e As System.EventArgs) Handles TrackBar1.Scroll
+        FirstValue = TrackBar1.Value
+        Label1.Text = TrackBar1Text & TrackBar1.Value
+        DrawGraphic(Grafikname, FirstValue, SecondValue, ThirdValue, FourthValue, FifthValue)
+    End Sub
+
+    Private Sub TrackBar2_Scroll(sender As System.Object, e As System.EventArgs) Handles TrackBar2.Scroll
+        SecondValue = TrackBar2.Value
+        Label2.Text = TrackBar2Text & TrackBar2.Value
+        DrawGraphic(Grafikname, FirstValue, SecondValue, ThirdValue, FourthValue, FifthValue)
+    End Sub
+
+    Private Sub TrackBar3_Scroll(sender As System.Object, e As System.EventArgs) Handles TrackBar3.Scroll
+        ThirdValue = TrackBar3.Value
+        Label3.Text = TrackBar3Text & TrackBar3.Value
+        DrawGraphic(Grafikname, FirstValue, SecondValue, ThirdValue, FourthValue, FifthValue)
+    End Sub
+
+    Private Sub TrackBar4_Scroll(sender As System.Object, e As System.EventArgs) Handles TrackBar4.Scroll
+        FourthValue = TrackBar4.Value
+        Label4.Text = TrackBar4Text & TrackBar4.Value
+        DrawGraphic(Grafikname, FirstValue, SecondValue, ThirdValue, FourthValue, FifthValue)
+    End Sub
+
+    Private Sub TrackBar5_Scroll(sender As System.Object, e As System.EventArgs) Handles TrackBar5.Scroll
+        FifthValue = TrackBar5.Value
+        Label5.Text = TrackBar5Text & TrackBar5.Value
+        DrawGraphic(Grafikname, FirstValue, SecondValue, ThirdValue, FourthValue, FifthValue)
+    End Sub
+
+    'Verlassen der Grafik: alles zurück wie beim Start
+    Private Sub Esc_Click(sender As System.Object, e As System.EventArgs) Handles Esc.Click
+        PictureBox1.Image = Nothing
+        ClearTrackbars()
+        Esc.Enabled = False
+        PrintButton.Enabled = False
+    End Sub
+
+    Private Sub Beenden_Click(sender As System.Object, e As System.EventArgs) Handles Beenden.Click
+        Me.Close()
+    End Sub
 End Class
