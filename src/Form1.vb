@@ -220,6 +220,27 @@ Partial Public Class Form1
         DrawGraphic(Grafikname, FirstValue, SecondValue, ThirdValue, FourthValue, FifthValue)
     End Sub
 
+    'Drucken auf DIN A4 quer (Papersize1 ist schon quer), auf Wunsch mit Druckvorschau
+    Private Sub PrintButton_Click(sender As System.Object, e As System.EventArgs) Handles PrintButton.Click
+        PageSettings1.PaperSize = Papersize1
+        PrintDocument1.DefaultPageSettings = PageSettings1
+        MsgAntwortDruckvorschau = MsgBox("Druckvorschau?", MsgBoxStyle.YesNo)
+        If MsgAntwortDruckvorschau = MsgBoxResult.Yes Then
+            PrintPreviewDialog1.Document = PrintDocument1
+            PrintPreviewDialog1.ShowDialog()
+        Else
+            PrintDialog1.Document = PrintDocument1
+            'Die Druckvorschau lässt unter Mono ihren Vorschau-Controller zurück: zurück zum Standard
+            PrintDocument1.PrintController = New Printing.StandardPrintController
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
+        End If
+    End Sub
+
+    'Die Grafik füllt die Zeichenfläche ab links oben
+    Private Sub PrintDocument1_PrintPage(sender As System.Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        e.Graphics.DrawImage(Bild, 0, 0, x_max, y_max)
+    End Sub
+
     'Verlassen der Grafik: alles zurück wie beim Start
     Private Sub Esc_Click(sender As System.Object, e As System.EventArgs) Handles Esc.Click
         PictureBox1.Image = Nothing

@@ -115,4 +115,17 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PrintedPageHoldsTheFigure()
+        Using f As New WindowsApplication1.Form1
+            Raise(f.GraphicButton27, "Click")
+            Dim preview As New PreviewPrintController
+            f.PrintDocument1.PrintController = preview
+            f.PrintDocument1.Print()
+            Dim page = preview.GetPreviewPageInfo()(0).Image
+            'Die Mitte der Seite, wo die Spirale beginnt
+            Assert.NotEmpty(Dark(page, New Rectangle(page.Width \ 3, page.Height \ 3, page.Width \ 3, page.Height \ 3)))
+        End Using
+    End Sub
+
 End Class
