@@ -251,6 +251,7 @@ Partial Public Class Form1
         ' FileNotFoundException, and a file that is not a valid image throws OutOfMemoryException.
         ' Neither is caught here.
         preview = Image.FromFile(StartupPath & "/Grafiken/G1.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
@@ -264,13 +265,15 @@ Partial Public Class Form1
         ' The file is read from disk again on every hover. No preview is cached between calls.
         preview = Image.FromFile(StartupPath & "/Grafiken/G2.jpg")
         ' Replaces whatever picture PictureBox1 showed before, including one from a different
-        ' button.
+        ' button. A previous preview is disposed; the drawn figure Bild stays for printing.
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G3_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton3.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G3.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
@@ -280,12 +283,14 @@ Partial Public Class Form1
     Private Sub G4_MouseMove(sender As System.Object, e As System.EventArgs) Handles FourParameterButton.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G4.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G5_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton5.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G5.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
@@ -295,30 +300,35 @@ Partial Public Class Form1
     Private Sub G6_MouseMove(sender As System.Object, e As System.EventArgs) Handles FiveParameterButton.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G6.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G7_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton7.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G7.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G8_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton8.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G8.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G9_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton9.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G9.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G10_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton10.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G10.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
@@ -328,120 +338,140 @@ Partial Public Class Form1
     Private Sub G11_MouseMove(sender As System.Object, e As System.EventArgs) Handles CircleCountButton.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G11.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G12_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton12.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G12.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G13_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton13.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G13.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G14_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton14.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G14.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G15_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton15.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G15.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G16_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton16.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G16.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G17_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton17.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G17.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G18_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton18.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G18.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G19_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton19.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G19.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G20_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton20.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G20.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G21_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton21.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G21.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G22_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton22.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G22.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G23_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton23.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G23.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G24_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton24.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G24.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G25_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton25.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G25.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G26_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton26.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G26.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G27_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton27.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G27.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G28_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton28.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G28.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G29_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton29.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G29.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
     Private Sub G30_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton30.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G30.jpg")
+        If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 

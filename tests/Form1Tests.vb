@@ -48,12 +48,17 @@ Public Class Form1Tests
     <Fact>
     Public Sub HoveringEachFigureButtonShowsItsPicture()
         Using f As New WindowsApplication1.Form1
+            Raise(f.GraphicButton26, "Click")
+            Dim figure = f.PictureBox1.Image
             For Each b In f.Controls.OfType(Of Button).Where(Function(c) c.Text.StartsWith("G"))
                 Dim before = f.PictureBox1.Image
                 Raise(b, "MouseHover")
                 Assert.NotNull(f.PictureBox1.Image)
                 Assert.NotSame(before, f.PictureBox1.Image)
+                'Das vorige Vorschaubild ist freigegeben, die Zeichnung bleibt für den Drucker
+                If before IsNot figure Then Assert.Throws(Of ArgumentException)(Function() before.Width)
             Next
+            Assert.NotEmpty(Dark(figure, Inside))
         End Using
     End Sub
 
