@@ -277,10 +277,7 @@ Partial Public Class Form1
         PictureBox1.Image = preview
     End Sub
 
-    ''' <summary>
-    ''' The button name differs from the others, but the picture is figure 4's (G4.jpg).
-    ''' </summary>
-    Private Sub G4_MouseMove(sender As System.Object, e As System.EventArgs) Handles FourParameterButton.MouseHover
+    Private Sub G4_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton4.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G4.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
@@ -294,10 +291,7 @@ Partial Public Class Form1
         PictureBox1.Image = preview
     End Sub
 
-    ''' <summary>
-    ''' The button name differs from the others, but the picture is figure 6's (G6.jpg).
-    ''' </summary>
-    Private Sub G6_MouseMove(sender As System.Object, e As System.EventArgs) Handles FiveParameterButton.MouseHover
+    Private Sub G6_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton6.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G6.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
@@ -332,10 +326,7 @@ Partial Public Class Form1
         PictureBox1.Image = preview
     End Sub
 
-    ''' <summary>
-    ''' The button name differs from the others, but the picture is figure 11's (G11.jpg).
-    ''' </summary>
-    Private Sub G11_MouseMove(sender As System.Object, e As System.EventArgs) Handles CircleCountButton.MouseHover
+    Private Sub G11_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton11.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G11.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()

@@ -7,14 +7,14 @@ Partial Class Form1
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents GraphicButton2 As System.Windows.Forms.Button
     Friend WithEvents GraphicButton3 As System.Windows.Forms.Button
-    Friend WithEvents FourParameterButton As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton4 As System.Windows.Forms.Button
     Friend WithEvents GraphicButton5 As System.Windows.Forms.Button
-    Friend WithEvents FiveParameterButton As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton6 As System.Windows.Forms.Button
     Friend WithEvents GraphicButton7 As System.Windows.Forms.Button
     Friend WithEvents GraphicButton8 As System.Windows.Forms.Button
     Friend WithEvents GraphicButton9 As System.Windows.Forms.Button
     Friend WithEvents GraphicButton10 As System.Windows.Forms.Button
-    Friend WithEvents CircleCountButton As System.Windows.Forms.Button
+    Friend WithEvents GraphicButton11 As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents GraphicButton12 As System.Windows.Forms.Button
     Friend WithEvents GraphicButton13 As System.Windows.Forms.Button
@@ -55,14 +55,14 @@ Partial Class Form1
         Me.GraphicButton1 = New System.Windows.Forms.Button()
         Me.GraphicButton2 = New System.Windows.Forms.Button()
         Me.GraphicButton3 = New System.Windows.Forms.Button()
-        Me.FourParameterButton = New System.Windows.Forms.Button()
+        Me.GraphicButton4 = New System.Windows.Forms.Button()
         Me.GraphicButton5 = New System.Windows.Forms.Button()
-        Me.FiveParameterButton = New System.Windows.Forms.Button()
+        Me.GraphicButton6 = New System.Windows.Forms.Button()
         Me.GraphicButton7 = New System.Windows.Forms.Button()
         Me.GraphicButton8 = New System.Windows.Forms.Button()
         Me.GraphicButton9 = New System.Windows.Forms.Button()
         Me.GraphicButton10 = New System.Windows.Forms.Button()
-        Me.CircleCountButton = New System.Windows.Forms.Button()
+        Me.GraphicButton11 = New System.Windows.Forms.Button()
         Me.GraphicButton12 = New System.Windows.Forms.Button()
         Me.GraphicButton13 = New System.Windows.Forms.Button()
         Me.GraphicButton14 = New System.Windows.Forms.Button()
@@ -111,18 +111,18 @@ Partial Class Form1
         Me.GraphicButton3.Size = New System.Drawing.Size(50, 28)
         Me.GraphicButton3.Text = "G3"
         Me.Controls.Add(Me.GraphicButton3)
-        Me.FourParameterButton.Location = New System.Drawing.Point(180, 12)
-        Me.FourParameterButton.Size = New System.Drawing.Size(50, 28)
-        Me.FourParameterButton.Text = "G4"
-        Me.Controls.Add(Me.FourParameterButton)
+        Me.GraphicButton4.Location = New System.Drawing.Point(180, 12)
+        Me.GraphicButton4.Size = New System.Drawing.Size(50, 28)
+        Me.GraphicButton4.Text = "G4"
+        Me.Controls.Add(Me.GraphicButton4)
         Me.GraphicButton5.Location = New System.Drawing.Point(236, 12)
         Me.GraphicButton5.Size = New System.Drawing.Size(50, 28)
         Me.GraphicButton5.Text = "G5"
         Me.Controls.Add(Me.GraphicButton5)
-        Me.FiveParameterButton.Location = New System.Drawing.Point(12, 46)
-        Me.FiveParameterButton.Size = New System.Drawing.Size(50, 28)
-        Me.FiveParameterButton.Text = "G6"
-        Me.Controls.Add(Me.FiveParameterButton)
+        Me.GraphicButton6.Location = New System.Drawing.Point(12, 46)
+        Me.GraphicButton6.Size = New System.Drawing.Size(50, 28)
+        Me.GraphicButton6.Text = "G6"
+        Me.Controls.Add(Me.GraphicButton6)
         Me.GraphicButton7.Location = New System.Drawing.Point(68, 46)
         Me.GraphicButton7.Size = New System.Drawing.Size(50, 28)
         Me.GraphicButton7.Text = "G7"
@@ -139,10 +139,10 @@ Partial Class Form1
         Me.GraphicButton10.Size = New System.Drawing.Size(50, 28)
         Me.GraphicButton10.Text = "G10"
         Me.Controls.Add(Me.GraphicButton10)
-        Me.CircleCountButton.Location = New System.Drawing.Point(12, 80)
-        Me.CircleCountButton.Size = New System.Drawing.Size(50, 28)
-        Me.CircleCountButton.Text = "G11"
-        Me.Controls.Add(Me.CircleCountButton)
+        Me.GraphicButton11.Location = New System.Drawing.Point(12, 80)
+        Me.GraphicButton11.Size = New System.Drawing.Size(50, 28)
+        Me.GraphicButton11.Text = "G11"
+        Me.Controls.Add(Me.GraphicButton11)
         Me.GraphicButton12.Location = New System.Drawing.Point(68, 80)
         Me.GraphicButton12.Size = New System.Drawing.Size(50, 28)
         Me.GraphicButton12.Text = "G12"
