@@ -245,7 +245,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Loads the preview picture for figure 1 into PictureBox1.
     ''' </summary>
-    Private Sub G1_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton1.MouseHover
+    Private Sub G1_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton1.MouseHover
         Dim preview As Image
         ' Image.FromFile keeps the file open until the Image is disposed. A missing file throws
         ' FileNotFoundException, and a file that is not a valid image throws OutOfMemoryException.
@@ -256,11 +256,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite the MouseMove in its name, this handler is wired to MouseHover. MouseHover fires
-    ''' once after the pointer rests on the button, not on every movement, so the file is read once
-    ''' per hover.
+    ''' MouseHover fires once after the pointer rests on the button, not on every movement, so the
+    ''' file is read once per hover.
     ''' </summary>
-    Private Sub G2_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton2.MouseHover
+    Private Sub G2_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton2.MouseHover
         Dim preview As Image
         ' The file is read from disk again on every hover. No preview is cached between calls.
         preview = Image.FromFile(StartupPath & "/Grafiken/G2.jpg")
@@ -270,196 +269,196 @@ Partial Public Class Form1
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G3_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton3.MouseHover
+    Private Sub G3_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton3.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G3.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G4_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton4.MouseHover
+    Private Sub G4_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton4.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G4.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G5_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton5.MouseHover
+    Private Sub G5_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton5.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G5.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G6_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton6.MouseHover
+    Private Sub G6_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton6.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G6.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G7_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton7.MouseHover
+    Private Sub G7_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton7.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G7.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G8_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton8.MouseHover
+    Private Sub G8_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton8.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G8.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G9_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton9.MouseHover
+    Private Sub G9_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton9.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G9.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G10_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton10.MouseHover
+    Private Sub G10_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton10.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G10.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G11_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton11.MouseHover
+    Private Sub G11_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton11.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G11.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G12_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton12.MouseHover
+    Private Sub G12_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton12.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G12.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G13_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton13.MouseHover
+    Private Sub G13_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton13.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G13.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G14_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton14.MouseHover
+    Private Sub G14_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton14.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G14.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G15_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton15.MouseHover
+    Private Sub G15_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton15.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G15.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G16_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton16.MouseHover
+    Private Sub G16_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton16.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G16.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G17_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton17.MouseHover
+    Private Sub G17_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton17.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G17.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G18_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton18.MouseHover
+    Private Sub G18_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton18.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G18.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G19_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton19.MouseHover
+    Private Sub G19_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton19.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G19.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G20_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton20.MouseHover
+    Private Sub G20_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton20.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G20.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G21_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton21.MouseHover
+    Private Sub G21_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton21.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G21.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G22_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton22.MouseHover
+    Private Sub G22_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton22.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G22.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G23_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton23.MouseHover
+    Private Sub G23_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton23.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G23.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G24_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton24.MouseHover
+    Private Sub G24_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton24.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G24.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G25_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton25.MouseHover
+    Private Sub G25_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton25.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G25.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G26_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton26.MouseHover
+    Private Sub G26_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton26.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G26.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G27_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton27.MouseHover
+    Private Sub G27_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton27.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G27.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G28_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton28.MouseHover
+    Private Sub G28_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton28.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G28.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G29_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton29.MouseHover
+    Private Sub G29_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton29.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G29.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
         PictureBox1.Image = preview
     End Sub
 
-    Private Sub G30_MouseMove(sender As System.Object, e As System.EventArgs) Handles GraphicButton30.MouseHover
+    Private Sub G30_MouseHover(sender As System.Object, e As System.EventArgs) Handles GraphicButton30.MouseHover
         Dim preview As Image
         preview = Image.FromFile(StartupPath & "/Grafiken/G30.jpg")
         If PictureBox1.Image IsNot Nothing AndAlso PictureBox1.Image IsNot Bild Then PictureBox1.Image.Dispose()
