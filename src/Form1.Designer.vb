@@ -47,6 +47,8 @@ Partial Class Form1
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Beenden As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
